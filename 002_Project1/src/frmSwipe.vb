@@ -1,0 +1,33 @@
+Option Strict Off
+Option Explicit On
+Friend Class frmSwipe
+	Inherits System.Windows.Forms.Form
+
+' Swipe result(cancel or ok )
+Dim m_nResult As Short
+
+Public Function DoModal() As Boolean
+
+	'Show form as modal dialog and get the result
+	ShowDialog
+	' Only 1 counts as confirmed; the window's close box leaves m_nResult unchanged, 0 on first
+	' use.
+	DoModal = (m_nResult = 1)
+
+End Function
+
+Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
+
+	m_nResult = 2
+	Me.Hide()
+
+End Sub
+
+Private Sub ok_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ok.Click
+
+	m_nResult = 1
+	' Hiding ends ShowDialog without disposing the form.
+	Me.Hide()
+
+End Sub
+End Class
