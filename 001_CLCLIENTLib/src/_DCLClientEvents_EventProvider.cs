@@ -48,6 +48,24 @@ namespace CLCLIENTLib {
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(objIn));
         }
 
+        /// <summary>
+        /// Unadvises each sink kept in m_aEventSinkHelpers, then releases the connection point.
+        /// Before Init has run there is nothing to release.
+        /// </summary>
+        public void Finalize()
+        {
+            if (this.m_ConnectionPoint == null)
+            {
+                return;
+            }
+            foreach (_DCLClientEvents_SinkHelper sinkHelper in this.m_aEventSinkHelpers)
+            {
+                this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+            }
+            System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+            this.m_ConnectionPoint = null;
+        }
+
         public void Dispose()
         {
             this.Finalize();
