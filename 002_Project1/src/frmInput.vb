@@ -19,15 +19,16 @@ End Function
 Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
 
 	m_nResult = 2
-	Me.Hide()
+	Me.Close()
 
 End Sub
 
 Private Sub ok_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ok.Click
 
 	m_nResult = 1
-	' Hiding ends ShowDialog without disposing the form.
-	Me.Hide()
+	' Closing a modal dialog ends ShowDialog without disposing it; Hide would leave the other
+	' forms disabled under Mono.
+	Me.Close()
 
 End Sub
 End Class

@@ -19,15 +19,16 @@ End Function
 Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
 
 	m_nResult = 2
-	Me.Hide()
+	Me.Close()
 
 End Sub
 
 Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
 
 	m_nResult = 1
-	' Hiding ends ShowDialog without disposing, so txtTransId and txtTip stay readable.
-	Me.Hide()
+	' Closing a modal dialog ends ShowDialog without disposing it, so txtTransId and txtTip stay
+	' readable; Hide would leave the other forms disabled under Mono.
+	Me.Close()
 
 End Sub
 End Class

@@ -8,7 +8,7 @@
 Public MustInherit Class FormTest
     Implements IDisposable
 
-    Friend ReadOnly Client As frmClient
+    Friend Client As frmClient
 
     Protected Sub New()
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
