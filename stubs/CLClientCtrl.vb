@@ -552,8 +552,9 @@ Public Class CLClientCtrl
         If Not CheckAccount(AccountNum) Then Return False
         Dim balance = ActiveGiftCard(AccountNum)
         If balance < 0 Then Return False
+        ' A look-up, not a transaction: TransId still names the last one, for UIAddTip and UIVoid.
         m_Balance = balance
-        Post(Kind.Inquire, AccountNum, 0, 0)
+        m_TransType = Kind.Inquire
         Return True
     End Function
 

@@ -54,9 +54,7 @@ Public Class CreditCardTests
     <Fact>
     Public Sub IdsGoOnFromTheJournalAfterARestart()
         Click(Client.cmdSale)
-        Client.Close()
-        Client = Global.Project1.My.MyProject.Forms.frmClient
-        Client.Show()
+        Restart()
         Click(Client.cmdSale)
         Assert.Matches("^Ok: TransId=2 ", Client.txtMessage.Text)
     End Sub

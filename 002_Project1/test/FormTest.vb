@@ -23,6 +23,13 @@ Public MustInherit Class FormTest
         Client.Close()
     End Sub
 
+    ''' <summary>Closes the form and starts it again, as a person restarting the program.</summary>
+    Friend Sub Restart()
+        Client.Close()
+        Client = Global.Project1.My.MyProject.Forms.frmClient
+        Client.Show()
+    End Sub
+
     Friend Sub Type(ByVal Account As String, Optional ByVal Amount As String = "100.00", Optional ByVal Tip As String = "0.00")
         Client.txtAccountNum.Text = Account
         Client.txtAmount.Text = Amount
