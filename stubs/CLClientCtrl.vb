@@ -133,11 +133,15 @@ Public Class CLClientCtrl
         Return True
     End Function
 
-    Private Function CheckCard(ByVal Account As String, ByVal Month As Integer, ByVal Amount As Integer) As Boolean
+    Private Function CheckCard(ByVal Account As String, ByVal Month As Integer) As Boolean
         If Not CheckAccount(Account) Then Return False
         If Month < 1 OrElse Month > 12 Then Return Fail("ExpMonth must be 1 to 12")
-        If Amount <= 0 Then Return Fail("Amount must be above 0")
         Return True
+    End Function
+
+    Private Function CheckAmount(ByVal Amount As Integer) As Boolean
+        If Amount > 0 Then Return True
+        Return Fail("Amount must be above 0")
     End Function
 
     ' The transactions of the journal by id, in the order they were made, with the tips and voids
@@ -219,6 +223,14 @@ Public Class CLClientCtrl
         Return -1
     End Function
 
+    ' Whether gift card Number is active and can pay Amount; if not, ErrText says why.
+    Private Function GiftCardCanPay(ByVal Number As String, ByVal Amount As Integer) As Boolean
+        Dim balance = ActiveGiftCard(Number)
+        If balance < 0 Then Return False
+        If balance < Amount Then Return Fail("Gift card " & Number & " has insufficient balance")
+        Return True
+    End Function
+
     ' Auth, Sale, Force and Credit: checks the card and posts the transaction. A Sale whose tag
     ' names a stored card is charged to that card.
     Private Function Charge(ByVal Kind As Kind, Optional ByVal Code As String = Nothing) As Boolean
@@ -234,15 +246,11 @@ Public Class CLClientCtrl
                 Return Fail("Tag " & m_Tag & " names no stored card")
             End If
         End If
-        If Not CheckCard(account, month, Amount) Then Return False
+        If Not CheckCard(account, month) OrElse Not CheckAmount(Amount) Then Return False
         If Kind = Kind.Sale AndAlso m_AccountType = 1 AndAlso (m_PINBlock = "" OrElse m_DUKPTValue = "" OrElse m_KeyPointer = "") Then
             Return Fail("A debit sale needs the PIN block, DUKPT value and key pointer")
         End If
-        If m_AccountType = GiftCard Then
-            Dim balance = ActiveGiftCard(account)
-            If balance < 0 Then Return False
-            If Kind <> Kind.Credit AndAlso balance < Amount + Tip Then Return Fail("Gift card " & account & " has insufficient balance")
-        End If
+        If m_AccountType = GiftCard AndAlso Not GiftCardCanPay(account, If(Kind = Kind.Credit, 0, Amount + Tip)) Then Return False
         Post(Kind, account, Amount, Tip, Code)
         m_LastCard = account
         If Kind = Kind.Sale Then
@@ -308,9 +316,7 @@ Public Class CLClientCtrl
     Public Function AddTip(ByVal nTransId As Integer, ByVal nNewTip As Integer) As Boolean Implements _DCLClient.AddTip
         Dim trans = FindTrans(nTransId)
         If trans Is Nothing Then Return False
-        If trans.AccountType = GiftCard AndAlso trans.Kind <> Kind.Credit AndAlso ActiveGiftCard(trans.Account) < nNewTip - trans.Tip Then
-            Return Fail("Gift card " & trans.Account & " has insufficient balance")
-        End If
+        If trans.AccountType = GiftCard AndAlso trans.Kind <> Kind.Credit AndAlso Not GiftCardCanPay(trans.Account, nNewTip - trans.Tip) Then Return False
         trans.Tip = nNewTip
         Append(trans, Kind.AddTip)
         Named(trans, Kind.AddTip)
@@ -416,8 +422,7 @@ Public Class CLClientCtrl
     ''' The PIN pad takes the entry for a valid card and an amount above 0.
     ''' </summary>
     Public Function PinpadRequestEntry(ByVal AccountNum As String, ByVal Amount As Integer, ByVal bIsRefund As Boolean) As Boolean Implements _DCLClient.PinpadRequestEntry
-        If Not CheckAccount(AccountNum) Then Return False
-        If Amount <= 0 Then Return Fail("Amount must be above 0")
+        If Not CheckAccount(AccountNum) OrElse Not CheckAmount(Amount) Then Return False
         m_PinpadEntries += 1
         m_PinpadPINBlock = Right(AccountNum, 4) & Amount.ToString("X8")
         m_PinpadDUKPTValue = "FFFF" & m_PinpadEntries.ToString("X6")
@@ -526,7 +531,7 @@ Public Class CLClientCtrl
     ''' Stores the card on the control under its tag, or under a tag made from the transaction.
     ''' </summary>
     Public Function UIStoreCard() As Boolean Implements _DCLClient.UIStoreCard
-        If Not CheckCard(AccountNum, ExpMonth, 1) Then Return False
+        If Not CheckCard(AccountNum, ExpMonth) Then Return False
         If m_Tag = "" Then m_Tag = "TAG" & NextId()
         Post(Kind.StoreCard, AccountNum, 0, 0)
         SaveCard(m_Tag, AccountNum, ExpMonth, ExpYear)
@@ -535,7 +540,7 @@ Public Class CLClientCtrl
 
     Public Function UIActivate() As Boolean Implements _DCLClient.UIActivate
         Dim active As Boolean
-        If Not CheckCard(AccountNum, ExpMonth, Amount) Then Return False
+        If Not CheckCard(AccountNum, ExpMonth) OrElse Not CheckAmount(Amount) Then Return False
         GiftCardBalance(AccountNum, active)
         If active Then Return Fail("Gift card " & AccountNum & " is already active")
         Post(Kind.Activate, AccountNum, Amount, 0)
