@@ -127,7 +127,7 @@ Public Class CLClientCtrl
     ' Digits, passing the Luhn check but for gift cards.
     Private Function CheckAccount(ByVal Account As String) As Boolean
         ErrText = ""
-        If Account = "" OrElse Not Account.All(AddressOf Char.IsDigit) OrElse (m_AccountType <> GiftCard AndAlso Not Luhn(Account)) Then
+        If Account = "" OrElse Account Like "*[!0-9]*" OrElse (m_AccountType <> GiftCard AndAlso Not Luhn(Account)) Then
             Return Fail("AccountNum is not a valid card number")
         End If
         Return True
