@@ -152,14 +152,15 @@ Public Class CLClientCtrl
         For Each line In File.ReadAllLines(JournalFile)
             Dim field = line.Split("|"c)
             Dim id = CInt(field(0))
-            Select Case CType(CInt(field(1)), Kind)
+            Dim kind = CType(CInt(field(1)), Kind)
+            Select Case kind
                 Case Kind.AddTip
                     journal(id).Tip = CInt(field(5))
                     journal(id).Tipped = True
                 Case Kind.Void
                     journal(id).Voided = True
                 Case Else
-                    journal(id) = New Trans With {.Id = id, .Kind = CType(CInt(field(1)), Kind), .AccountType = CInt(field(2)), .Account = field(3), .Amount = CInt(field(4)), .Tip = CInt(field(5)), .AuthCode = field(6)}
+                    journal(id) = New Trans With {.Id = id, .Kind = kind, .AccountType = CInt(field(2)), .Account = field(3), .Amount = CInt(field(4)), .Tip = CInt(field(5)), .AuthCode = field(6)}
             End Select
         Next
         Return journal
@@ -263,6 +264,7 @@ Public Class CLClientCtrl
     ' An Auth, Sale, Force or Credit in the journal that is not voided, or Nothing with ErrText.
     Private Function FindTrans(ByVal nTransId As Integer) As Trans
         Dim trans As Trans = Nothing
+        ErrText = ""
         If Not ReadJournal().TryGetValue(nTransId, trans) OrElse trans.Kind > Kind.Credit Then
             Fail("Transaction " & nTransId & " is not in the journal")
             Return Nothing
@@ -320,7 +322,6 @@ Public Class CLClientCtrl
         trans.Tip = nNewTip
         Append(trans, Kind.AddTip)
         Named(trans, Kind.AddTip)
-        ErrText = ""
         Return True
     End Function
 
@@ -329,7 +330,6 @@ Public Class CLClientCtrl
         If trans Is Nothing Then Return False
         Append(trans, Kind.Void)
         Named(trans, Kind.Void)
-        ErrText = ""
         Return True
     End Function
 
