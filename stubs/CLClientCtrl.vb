@@ -57,7 +57,7 @@ Public Class CLClientCtrl
     Private m_TransType As Kind
     Private m_LastAuth As Integer
     Private m_LastCard As String = ""
-    Private m_LastSaleGiftCard As String
+    Private m_LastSaleCard As String
     Private m_Balance As Integer
     Private m_Finalized, m_UnFinalized As New List(Of Trans)
 
@@ -235,30 +235,35 @@ Public Class CLClientCtrl
     ' Auth, Sale, Force and Credit: checks the card and posts the transaction. A Sale whose tag
     ' names a stored card is charged to that card.
     Private Function Charge(ByVal Kind As Kind, Optional ByVal Code As String = Nothing) As Boolean
-        Dim account = AccountNum
-        Dim month = ExpMonth
-        Dim stored As String() = Nothing
-        If Kind = Kind.Sale AndAlso m_Tag <> "" Then
-            stored = FindCard(m_Tag)
-            If stored IsNot Nothing Then
-                account = stored(1)
-                month = CInt(stored(2))
-            ElseIf Not m_StoreCardAfterTrans Then
-                Return Fail("Tag " & m_Tag & " names no stored card")
+        Try
+            Dim account = AccountNum
+            Dim month = ExpMonth
+            Dim stored As String() = Nothing
+            If Kind = Kind.Sale AndAlso m_Tag <> "" Then
+                stored = FindCard(m_Tag)
+                If stored IsNot Nothing Then
+                    account = stored(1)
+                    month = CInt(stored(2))
+                ElseIf Not m_StoreCardAfterTrans Then
+                    Return Fail("Tag " & m_Tag & " names no stored card")
+                End If
             End If
-        End If
-        If Not CheckCard(account, month) OrElse Not CheckAmount(Amount) Then Return False
-        If Kind = Kind.Sale AndAlso m_AccountType = 1 AndAlso (m_PINBlock = "" OrElse m_DUKPTValue = "" OrElse m_KeyPointer = "") Then
-            Return Fail("A debit sale needs the PIN block, DUKPT value and key pointer")
-        End If
-        If m_AccountType = GiftCard AndAlso Not GiftCardCanPay(account, If(Kind = Kind.Credit, 0, Amount + Tip)) Then Return False
-        Post(Kind, account, Amount, Tip, Code)
-        m_LastCard = account
-        If Kind = Kind.Sale Then
-            m_LastSaleGiftCard = If(m_AccountType = GiftCard, account, "")
-            If stored Is Nothing AndAlso m_Tag <> "" Then SaveCard(m_Tag, account, month, ExpYear)
-        End If
-        Return True
+            If Not CheckCard(account, month) OrElse Not CheckAmount(Amount) Then Return False
+            If Kind = Kind.Sale AndAlso m_AccountType = 1 AndAlso (m_PINBlock = "" OrElse m_DUKPTValue = "" OrElse m_KeyPointer = "") Then
+                Return Fail("A debit sale needs the PIN block, DUKPT value and key pointer")
+            End If
+            If m_AccountType = GiftCard AndAlso Not GiftCardCanPay(account, If(Kind = Kind.Credit, 0, Amount + Tip)) Then Return False
+            Post(Kind, account, Amount, Tip, Code)
+            m_LastCard = account
+            If Kind = Kind.Sale Then
+                m_LastSaleCard = account
+                If stored Is Nothing AndAlso m_Tag <> "" Then SaveCard(m_Tag, account, month, ExpYear)
+            End If
+            Return True
+        Finally
+            ' The commercial card flag has no off switch, so it marks this one request.
+            m_Commercial = False
+        End Try
     End Function
 
     ' An Auth, Sale, Force or Credit in the journal that is not voided, or Nothing with ErrText.
@@ -408,9 +413,10 @@ Public Class CLClientCtrl
         Return TestCards.Contains(AccountNum)
     End Function
 
+    ' Whether the card of the last Sale, whatever its account type, is a gift card active here.
     Public Function GetIsPrepaid() As Boolean Implements _DCLClient.GetIsPrepaid
         Dim active As Boolean
-        If m_LastSaleGiftCard <> "" Then GiftCardBalance(m_LastSaleGiftCard, active)
+        If m_LastSaleCard <> "" Then GiftCardBalance(m_LastSaleCard, active)
         Return active
     End Function
 

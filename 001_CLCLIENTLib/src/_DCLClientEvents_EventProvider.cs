@@ -48,11 +48,16 @@ namespace CLCLIENTLib {
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(objIn));
         }
 
+        ~_DCLClientEvents_EventProvider()
+        {
+            this.Release();
+        }
+
         /// <summary>
         /// Unadvises each sink kept in m_aEventSinkHelpers, then releases the connection point.
         /// Before Init has run there is nothing to release.
         /// </summary>
-        public void Finalize()
+        private void Release()
         {
             if (this.m_ConnectionPoint == null)
             {
@@ -68,7 +73,7 @@ namespace CLCLIENTLib {
 
         public void Dispose()
         {
-            this.Finalize();
+            this.Release();
             // The cleanup has already run, so the finalizer must not repeat it.
             System.GC.SuppressFinalize(this);
         }

@@ -220,10 +220,12 @@ Friend Class frmClient
     End Sub
 
     ''' <summary>
-    ''' This copies the input boxes onto the control. Every handler that uses the typed card calls
+    ''' This copies the input boxes onto the control and sets the credit card account type, 0, in
+    ''' place of a type that an earlier click left. Every handler that uses the typed card calls
     ''' it before the transaction.
     ''' </summary>
     Private Sub SetParameters()
+        CLClient1.SetAccountType(0)
         CLClient1.AccountNum = txtAccountNum.Text
         ' CInt throws on empty or non-numeric text and rounds a decimal, so "12.5" gives 12. This
         ' runs before the call, so a bad expiry stops the click without contacting the control.
@@ -265,11 +267,13 @@ Friend Class frmClient
         CLClient1.SetStationIdString("GOLF88")
         CLClient1.SetInvoiceNum("BANQUET1234")
         Dim Result As Boolean
-        ' CheckState is tested as a Boolean, so Indeterminate also counts as checked. Nothing here
-        ' clears the commercial flag when the box is unchecked.
+        ' CheckState is tested as a Boolean, so Indeterminate also counts as checked. The control
+        ' takes the commercial flag for one request; an unchecked box clears the tax.
         If Me.CommercialCardFlag.CheckState Then
             CLClient1.SetIsCommercialCardFlag()
             CLClient1.SetTaxAmount(CInt(200))
+        Else
+            CLClient1.SetTaxAmount(0)
         End If
         Result = CLClient1.Auth() 
         If Result Then
@@ -297,6 +301,8 @@ Friend Class frmClient
         If Me.CommercialCardFlag.CheckState Then
             CLClient1.SetIsCommercialCardFlag()
             CLClient1.SetTaxAmount(CInt(200))
+        Else
+            CLClient1.SetTaxAmount(0)
         End If
 
         If CLClient1.Sale() Then
@@ -440,11 +446,14 @@ Friend Class frmClient
         input = frmInput.DoModal()
         If input Then
             CLClient1.SetTag(frmInput.Input_Renamed.Text)
+            CLClient1.SetAccountType(0)
             ' This is the raw value, not scaled. SetParameters would produce the same 100 from
             ' "1.00", so this sale is for 1.00 whatever the Amount box says.
             CLClient1.Amount = 100
             MsgBox("Please wait...")
             input = CLClient1.Sale()
+            ' The tag is for this sale only, so later sales charge their own card.
+            CLClient1.SetTag("")
             If input Then
                 ShowResult()
             Else
@@ -471,23 +480,28 @@ Friend Class frmClient
                 CLClient1.SetStoreCardAfterTrans(True)
                 frmInput.Input_Renamed.Text = ""
                 frmInput.caution.Text = "Please input the tag!"
-                frmInput.DoModal()
-                ' The tag is read from the box whatever the second dialog returned.
-                tag = frmInput.Input_Renamed.Text
-                MsgBox("Please wait...")
-                CLClient1.SetTag(tag)
-                CLClient1.AccountNum = "4111111111111111"
-                CLClient1.ExpMonth = 12
-                CLClient1.ExpYear = 15
-                ' The same unscaled 100 as SaleWithTag. The card number and expiry above replace
-                ' whatever the form fields hold, so the typed account is ignored here.
-                CLClient1.Amount = 100
-                result = CLClient1.Sale()
-                if result then
-                ShowResult()
-                 else 
-                 ShowError()
-                End if
+                ' A cancelled tag dialog sends no sale.
+                If frmInput.DoModal() Then
+                    tag = frmInput.Input_Renamed.Text
+                    MsgBox("Please wait...")
+                    CLClient1.SetTag(tag)
+                    CLClient1.SetAccountType(0)
+                    CLClient1.AccountNum = "4111111111111111"
+                    CLClient1.ExpMonth = 12
+                    CLClient1.ExpYear = 15
+                    ' The same unscaled 100 as SaleWithTag. The card number and expiry above replace
+                    ' whatever the form fields hold, so the typed account is ignored here.
+                    CLClient1.Amount = 100
+                    result = CLClient1.Sale()
+                    if result then
+                    ShowResult()
+                     else 
+                     ShowError()
+                    End if
+                End If
+                ' The card is stored by this sale only: later sales neither store a card nor use the tag.
+                CLClient1.SetStoreCardAfterTrans(False)
+                CLClient1.SetTag("")
             End If
         End If
 
@@ -512,8 +526,7 @@ Friend Class frmClient
         result = frmSwipe.DoModal()
         If result Then
             CLClient1.TrackData = frmSwipe.SwipeText.Text
-            ' Debit uses account type 1. The gift card handlers use 4. The credit card handlers do
-            ' not set a type themselves.
+            ' Debit uses account type 1. The gift card handlers use 4. The credit card handlers set 0.
             CLClient1.SetAccountType(1)
             CLClient1.Amount = txtAmount.Text * 100
             ' If entry fails, no PIN values are read and no sale is sent.

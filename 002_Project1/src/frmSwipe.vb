@@ -9,9 +9,9 @@ Dim m_nResult As Short
 Public Function DoModal() As Boolean
 
 	'Show form as modal dialog and get the result
+	' Only 1 counts as confirmed; it is cleared first, so the window's close box cancels.
+	m_nResult = 0
 	ShowDialog
-	' Only 1 counts as confirmed; the window's close box leaves m_nResult unchanged, 0 on first
-	' use.
 	DoModal = (m_nResult = 1)
 
 End Function

@@ -39,6 +39,9 @@ Public Class CreditCardTests
         Assert.Matches("^Ok: TransId=2 AuthCode=\d{6} TransType=2$", Client.txtMessage.Text)
         Assert.Equal({"0", "0", "0"}, Journal()(0).Skip(7).Take(3))
         Assert.Equal({"200", "1", "1"}, Journal()(1).Skip(7).Take(3))
+        Client.CommercialCardFlag.CheckState = CheckState.Unchecked
+        Click(Client.cmdSale)
+        Assert.Equal({"0", "0", "1"}, Journal()(2).Skip(7).Take(3))
     End Sub
 
     <Fact>
@@ -108,6 +111,7 @@ Public Class CreditCardTests
         Click(Client.cmdSale)
         Click(Client.cmdVoid, Trans("1"))
         Assert.Matches("^Ok: TransId=1 AuthCode=\d{6} TransType=6$", Client.txtMessage.Text)
+        Assert.Empty(Click(Client.cmdVoid, Shut))
         Click(Client.cmdVoid, Trans("1"))
         Assert.Equal("Error: Transaction 1 is already voided", Client.txtMessage.Text)
     End Sub

@@ -89,6 +89,9 @@ Public MustInherit Class FormTest
                End Sub
     End Function
 
+    ''' <summary>Closes a dialog with the window's close box.</summary>
+    Friend Shared ReadOnly Shut As Action(Of Form) = Sub(dialog) dialog.Close()
+
     Friend Shared ReadOnly Cancel As Action(Of Form) = Sub(dialog) dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = "Cancel").PerformClick()
 
 End Class

@@ -1,7 +1,7 @@
 Public Class GiftDebitStoredTests
     Inherits FormTest
 
-    Private Const GiftCard As String = "6006491234567890"
+    Private Const GiftCard As String = "6006491234567891"
 
     Private Function Inquire() As String
         Click(Client._clcuiGCInquire_2)
@@ -35,6 +35,9 @@ Public Class GiftDebitStoredTests
         Assert.Matches("TransType=8$", Client.txtMessage.Text)
         Click(Client._clcuiGCSale_7)
         Assert.Equal("Error: Gift card " & GiftCard & " is not active", Client.txtMessage.Text)
+        Type("4111111111111111")
+        Click(Client.cmdSale)
+        Assert.Equal("0", Journal().Last()(2))
     End Sub
 
     <Fact>
@@ -101,14 +104,21 @@ Public Class GiftDebitStoredTests
         Assert.Matches("^Ok: TransId=1 AuthCode=\d{6} TransType=2$", Client.txtMessage.Text)
         Type("5555555555554444")
         Click(Client.cmdAuth)
+        Click(Client._clcuiGCInquire_2)
         Click(Client.SaleWithTag, Input("GUEST7"))
         Assert.Matches("^Ok: TransId=3 AuthCode=\d{6} TransType=2$", Client.txtMessage.Text)
-        Assert.Equal({"1111", "100", "GUEST7"}, Journal()(2).Where(Function(field, index) index = 3 OrElse index = 4 OrElse index = 15))
+        Assert.Equal({"0", "1111", "100", "GUEST7"}, Journal()(2).Where(Function(field, index) index = 2 OrElse index = 3 OrElse index = 4 OrElse index = 15))
+        Click(Client.cmdSale)
+        Assert.Equal({"4444", ""}, Journal()(3).Where(Function(field, index) index = 3 OrElse index = 15))
     End Sub
 
     <Fact>
     Public Sub SaleWithATagNeverStoredIsRefused()
         Click(Client.StoreCardWithTag, Input("0"))
+        Click(Client.SaleWithTag, Input("NOSUCH"))
+        Assert.Equal("Error: Tag NOSUCH names no stored card", Client.txtMessage.Text)
+        Assert.Empty(Click(Client.StoreCardWithTag, Input("1"), Cancel))
+        Click(Client.StoreCardWithTag, Input("1"), Input("GUEST7"))
         Click(Client.SaleWithTag, Input("NOSUCH"))
         Assert.Equal("Error: Tag NOSUCH names no stored card", Client.txtMessage.Text)
     End Sub
