@@ -271,7 +271,7 @@ Friend Class frmClient
         ' takes the commercial flag for one request; an unchecked box clears the tax.
         If Me.CommercialCardFlag.CheckState Then
             CLClient1.SetIsCommercialCardFlag()
-            CLClient1.SetTaxAmount(CInt(200))
+            CLClient1.SetTaxAmount(200)
         Else
             CLClient1.SetTaxAmount(0)
         End If
@@ -285,12 +285,12 @@ Friend Class frmClient
         Dim str As String = "CanForce: "
         ' This is queried whether the auth succeeded or failed.
         CanForce = CLClient1.GetCanForce()
-        If canforce Then
+        If CanForce Then
         str = str & "True" 
         Else
         str = str & "False"
         End If
-        MsgBox(Str)
+        MsgBox(str)
     End Sub
 
 
@@ -300,7 +300,7 @@ Friend Class frmClient
 
         If Me.CommercialCardFlag.CheckState Then
             CLClient1.SetIsCommercialCardFlag()
-            CLClient1.SetTaxAmount(CInt(200))
+            CLClient1.SetTaxAmount(200)
         Else
             CLClient1.SetTaxAmount(0)
         End If
