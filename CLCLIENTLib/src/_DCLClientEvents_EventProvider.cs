@@ -15,28 +15,10 @@ namespace CLCLIENTLib {
 
         private void Init()
         {
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
-            System.Guid tempGUID = new System.Guid(new byte[] {
-                        108,
-                        164,
-                        67,
-                        54,
-                        210,
-                        74,
-                        211,
-                        17,
-                        173,
-                        152,
-                        0,
-                        160,
-                        201,
-                        17,
-                        197,
-                        180});
+            System.Guid eventsIid = typeof(CLCLIENTLib._DCLClientEvents).GUID;
             // Asks the component for the connection point of the event interface named by
-            // tempGUID.
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tempConnectionPoint));
+            // eventsIid.
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref eventsIid, out this.m_ConnectionPoint);
             // Sinks attached through this provider are tracked here so they can be released later.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
