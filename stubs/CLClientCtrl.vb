@@ -184,10 +184,10 @@ Public Class CLClientCtrl
         Dim trans As New Trans With {.Id = NextId(), .Kind = Kind, .AccountType = m_AccountType, .Account = If(m_AccountType = GiftCard, Account, Right(Account, 4)), .Amount = Amount, .Tip = Tip}
         trans.AuthCode = If(Code, ((trans.Id * 7919L + Amount) Mod 1000000).ToString("000000"))
         Append(trans, Kind)
-        Named(trans, Kind)
+        SetResult(trans, Kind)
     End Sub
 
-    Private Sub Named(ByVal Trans As Trans, ByVal Kind As Kind)
+    Private Sub SetResult(ByVal Trans As Trans, ByVal Kind As Kind)
         TransId = Trans.Id
         AuthCode = Trans.AuthCode
         m_TransType = Kind
@@ -326,7 +326,7 @@ Public Class CLClientCtrl
         If trans.AccountType = GiftCard AndAlso trans.Kind <> Kind.Credit AndAlso Not GiftCardCanPay(trans.Account, nNewTip - trans.Tip) Then Return False
         trans.Tip = nNewTip
         Append(trans, Kind.AddTip)
-        Named(trans, Kind.AddTip)
+        SetResult(trans, Kind.AddTip)
         Return True
     End Function
 
@@ -334,7 +334,7 @@ Public Class CLClientCtrl
         Dim trans = FindTrans(nTransId)
         If trans Is Nothing Then Return False
         Append(trans, Kind.Void)
-        Named(trans, Kind.Void)
+        SetResult(trans, Kind.Void)
         Return True
     End Function
 
